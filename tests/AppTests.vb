@@ -18,6 +18,7 @@ Public Class AppTests
 
     Private Shared Sub TypeAndPressEnter(Box As TextBox, Text As String)
         Box.Text = Text
+        '&H100 is WM_KEYDOWN, the message that a key press sends the box.
         Box.WindowTarget.OnMessage(Message.Create(Box.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
     End Sub
 
