@@ -78,7 +78,7 @@ Namespace My
             My.Computer.Audio.Play(My.Resources.agh, AudioPlayMode.WaitToComplete)
             My.Forms.Form1.Hide()
             MsgBox("it fucking died")
-            Throw e.Exception
+            e.ExitApplication = True
         End Sub
     End Class
 End Namespace
